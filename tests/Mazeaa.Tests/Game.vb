@@ -8,6 +8,8 @@ Imports Maze_aa
 ''' </summary>
 Module Game
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Private ReadOnly onKeyDown As MethodInfo = GetType(Control).GetMethod("OnKeyDown", Hidden)
+    Private ReadOnly onTick As MethodInfo = GetType(Timer).GetMethod("OnTick", Hidden)
 
     Public Function Start() As Form1
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
@@ -45,13 +47,13 @@ Module Game
 
     Public Sub Press(ByVal form As Form1, ByVal ParamArray keys() As Keys)
         For Each key As Keys In keys
-            GetType(Control).GetMethod("OnKeyDown", Hidden).Invoke(form, {New KeyEventArgs(key)})
+            onKeyDown.Invoke(form, {New KeyEventArgs(key)})
         Next
     End Sub
 
     Public Sub Tick(ByVal form As Form1, Optional ByVal times As Integer = 1)
         For i As Integer = 1 To times
-            GetType(Timer).GetMethod("OnTick", Hidden).Invoke(form.Timer1, {EventArgs.Empty})
+            onTick.Invoke(form.Timer1, {EventArgs.Empty})
         Next
     End Sub
 
