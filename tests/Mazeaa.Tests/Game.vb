@@ -79,6 +79,21 @@ Module Game
         Return ids.ToArray()
     End Function
 
+    ''' <summary>
+    ''' Waits up to five seconds for Rpassword.exe processes that were not running before: Shell
+    ''' returns once the process is forked, and its command line names Rpassword.exe only once Mono
+    ''' runs it.
+    ''' </summary>
+    Public Function PasswordToolsStartedSince(ByVal before As Integer()) As Integer()
+        Dim started As Integer() = {}
+        For attempt As Integer = 1 To 50
+            started = PasswordTools().Except(before).ToArray()
+            If started.Length > 0 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return started
+    End Function
+
     Public Function Field(ByVal form As Form1, ByVal name As String) As Object
         Return GetType(Form1).GetField(name, Hidden).GetValue(form)
     End Function

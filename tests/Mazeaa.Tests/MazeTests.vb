@@ -139,15 +139,14 @@ Public Class MazeTests
     Public Sub PasswordSettingCancelledStartsNoTool()
         Dim before As Integer() = PasswordTools()
         Assert.Equal({"確認"}, Click(form.MenuItem12, "Cancel"))
-        Assert.Equal(before, PasswordTools())
+        Assert.Empty(PasswordToolsStartedSince(before))
     End Sub
 
     <Fact>
     Public Sub PasswordSettingConfirmedStartsTheToolAndTheGameGoesOn()
         Dim before As Integer() = PasswordTools()
         Assert.Equal({"確認"}, Click(form.MenuItem12))
-        Dim started As Integer = Assert.Single(PasswordTools().Except(before))
-        Process.GetProcessById(started).Kill()
+        Process.GetProcessById(Assert.Single(PasswordToolsStartedSince(before))).Kill()
         Assert.False(form.IsDisposed)
         Assert.Equal("Maze Quick Box", form.Text)
     End Sub
