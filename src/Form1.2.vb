@@ -228,7 +228,9 @@ err:
             End If
         End If
 
-        direct3DDevice_.Dispose()
+        If Not (direct3DDevice_ Is Nothing) Then
+            direct3DDevice_.Dispose()
+        End If
         Me.Timer1.Dispose()
         MyBase.Dispose(disposing)
     End Sub 'Dispose
@@ -241,7 +243,7 @@ err:
 
     ''' <summary>
     ''' Tries hardware vertex processing, then software vertex processing, then the reference
-    ''' device; returns Nothing if all three fail.
+    ''' device; if all three fail, it shows the error and ends the program.
     ''' </summary>
     Private Function CreateDirect3DDevice(ByVal presentParams As PresentParameters) As Device
         Dim device3D As Device = Nothing
@@ -254,7 +256,8 @@ err:
                 Try
                     device3D = New Device(0, DeviceType.Reference, Me, CreateFlags.SoftwareVertexProcessing, presentParams)
                 Catch
-                    device3D = Nothing
+                    MsgBox("エラーが発生しました、アプリケーションを終了します。" & Str(Err.Number), MsgBoxStyle.OkOnly, "エラー")
+                    End
                 End Try 'try/catch
             End Try 'try/catch
         End Try 'try/catch
