@@ -15,7 +15,6 @@ Partial Public Class Form1
         ' to the form. This covers an unopenable data file, a failed read and a failed mesh
         ' creation.
         On Error GoTo err
-        Dim fmax As Integer
         ' Timer1 stays off while the maze is reloaded. It is switched back on only as the last
         ' step, after the countdown, meshes and camera are all set.
         Timer1.Enabled = False
@@ -32,7 +31,6 @@ Partial Public Class Form1
             Label4.Visible = False
         End If
         Dim Person As Person
-        Dim fname As String
         Dim mp As Integer
         Dim i As Integer
         ' Indices 1 to 10201 are cleared, and 10201 is 101 x 101. dm_aa must therefore have an
@@ -50,19 +48,15 @@ Partial Public Class Form1
         ' The cursor is reset both after the read and in the error block, so the error message
         ' never appears under a wait cursor.
         Cursor.Current = Cursors.WaitCursor
-        Dim fp As Long
-
-        ' Random mode needs a fixed record length, and Len(Person) sets it. Every record in the
-        ' file must be exactly the size of Person, and record i is read into dm_aa(i).
-        fp = Len(Person)
 
         ' FreeFile returns a file number not currently in use, so mp does not clash with other
         ' open files.
         mp = FreeFile()
         ' The file name has no folder, so it is looked up in the current working directory, not
         ' necessarily the program's folder. If it cannot be opened, the error handler ends the
-        ' program.
-        FileOpen(mp, "Maze-1.mazedat", OpenMode.Random, , , fp)
+        ' program. Random mode needs a fixed record length, and Len(Person) sets it. Every record
+        ' in the file must be exactly the size of Person, and record i is read into dm_aa(i).
+        FileOpen(mp, "Maze-1.mazedat", OpenMode.Random, , , Len(Person))
         ' FileGet record numbers start at 1, which is why both loops run from 1. Only the Namea
         ' field of each record is kept.
         For i = 1 To 10201
@@ -81,10 +75,8 @@ Partial Public Class Form1
         ta = 0
         ' ta and tb start from zero on every load, before Timer1 is enabled.
         tb = 0
-        Dim time_str As String
         ' Str adds a leading space for non-negative numbers, so the label shows " 360" or " 720".
-        time_str = Str(time_aa)
-        Label1.Text = time_str
+        Label1.Text = Str(time_aa)
         ' Mesh.Box takes width, height and depth in that order. Every wall here is 1 high and 1
         ' deep, and only the width varies. The boxes are centered at the origin, and nothing in
         ' this method positions them. direct3DDevice_ must already exist, or the call fails and
@@ -1049,24 +1041,10 @@ Partial Public Class Form1
         camv_x = 0.0
         camv_y = -0.7
         camv_z = 100.0
-        Dim cam_up As Vector3
-        Dim cam_pos As Vector3
-        Dim cam_view As Vector3
-        cam_pos.X = camp_x
-        cam_pos.Y = camp_y
-        cam_pos.Z = camp_z
-        cam_view.X = camv_x
-        cam_view.Y = camv_y
-        cam_view.Z = camv_z
-        ' Up is +Y.
-        cam_up.X = 0
-        cam_up.Y = 1
-        cam_up.Z = 0
-        ' LookAtLH builds a left-handed view, so +Z points into the screen. The target must differ
-        ' from the eye and must not lie straight above or below it, or the view matrix becomes
-        ' degenerate.
-        direct3DDevice_.Transform.View = Matrix.LookAtLH(cam_pos, cam_view, _
-            cam_up)
+        ' LookAtLH builds a left-handed view with +Y up, so +Z points into the screen. The target
+        ' must differ from the eye and must not lie straight above or below it, or the view matrix
+        ' becomes degenerate.
+        direct3DDevice_.Transform.View = Matrix.LookAtLH(New Vector3(camp_x, camp_y, camp_z), New Vector3(camv_x, camv_y, camv_z), New Vector3(0, 1, 0))
 
         ' start_aa is set only after the maze, meshes and camera are ready.
         start_aa = 1
@@ -1081,7 +1059,7 @@ err:
         Cursor.Current = Cursors.Default
         ' End stops the whole program at once, so no code runs after the message box. Str puts a
         ' space before a non-negative number, so error 5 is shown as "... 5".
-        MsgBox("エラーが発生しました、アプリケーションを終了します" & Str(Err.Number), 0, "エラー")
+        MsgBox("エラーが発生しました、アプリケーションを終了します" & Str(Err.Number), MsgBoxStyle.OkOnly, "エラー")
         End
     End Sub
 #End Region
