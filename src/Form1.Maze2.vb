@@ -15,9 +15,7 @@ Partial Public Class Form1
         On Error GoTo err_MenuItem3
         Dim FileNum As Integer
         Dim RecData As New Person
-        Dim RecLen As Long
         Dim i As Integer
-        Dim j As Integer
         ' Timer1 is stopped before the grid and meshes are replaced, and it is restarted only as
         ' the last step of this handler. The MsgBox below runs a modal message loop, and a Windows
         ' Forms timer still ticks inside that loop. Without this line, a tick could run against a
@@ -26,11 +24,11 @@ Partial Public Class Form1
         Label2.Visible = False     'Label2を隠す
         ' Both menu items are disabled when a stage starts, and nothing in this handler turns them
         ' back on.
-        MenuItem9.Enabled = False    'パスワード設定 
-        MenuItem10.Enabled = False     '解読モード 
-        Label3.Visible = True     '1番目の木構造 
+        MenuItem9.Enabled = False    '通常モード
+        MenuItem10.Enabled = False     'ロングタイムモード
+        Label3.Visible = True     'TIME表示
         Label1.Visible = True     'タイマー 
-        If Label2.Visible = True Then     'ブロックスキップメッセージ表示中ならば消す 
+        If Label2.Visible = True Then     'GAME OVER表示中ならば消す
             Label2.Visible = False
         End If
         If Label4.Visible = True Then     'ステージクリアメッセージ表示中ならば消す
@@ -38,8 +36,8 @@ Partial Public Class Form1
         End If
         ' 10201 is 101 × 101, one entry per maze cell, so dm_aa must allow index 10201. The same
         ' count drives the file read below, so the two loops must change together.
-        For j = 1 To 10201
-            dm_aa(j) = 0     'ディスプレイをクリア 
+        For i = 1 To 10201
+            dm_aa(i) = 0     '迷路データをクリア
         Next
         ' A missing password only produces a warning, and loading continues either way.
         If pass_qaa = 0 Then 'パスワードが設定されていない場合
@@ -49,30 +47,26 @@ Partial Public Class Form1
         game_aa = 2
         ' The default cursor is restored on both the success path and the error path.
         Cursor.Current = Cursors.WaitCursor 'マウスカーソル砂時計モード
-        ' Len of the structure gives the fixed record length for Random mode. It must equal the
-        ' length used when Maze-2.mazedat was written. Record i is read from byte offset (i - 1) *
-        ' RecLen, so any size change in Person shifts every record after the first.
-        RecLen = Len(RecData)
         ' FreeFile returns the next file number not in use, so this number does not clash with
         ' files open elsewhere.
         FileNum = FreeFile()
         ' The file name is relative, so it is resolved against the process's current directory.
-        ' That need not be the folder that holds the executable.
-        FileOpen(FileNum, "Maze-2.mazedat", OpenMode.Random, , , RecLen)
+        ' That need not be the folder that holds the executable. Len of the structure gives the
+        ' fixed record length for Random mode. It must equal the length used when Maze-2.mazedat
+        ' was written. Record i is read from byte offset (i - 1) * Len(RecData), so any size
+        ' change in Person shifts every record after the first.
+        FileOpen(FileNum, "Maze-2.mazedat", OpenMode.Random, , , Len(RecData))
         ' Record numbers in a Random file start at 1, so record i lands directly in dm_aa(i). This
         ' handler never writes index 0 of dm_aa.
         For i = 1 To 10201     '10201ブロック
             FileGet(FileNum, RecData, i)
             dm_aa(i) = RecData.Namea
         Next
-        ' FileClose takes an array of file numbers. Wrapping FileNum closes only the file opened
-        ' above.
-        Dim filen() As Integer = {FileNum}
-        FileClose(filen)
+        FileClose(FileNum)
         Cursor.Current = Cursors.Default
         ' 360 is the default countdown, and time_mode = 1 doubles it to 720.
         time_aa = 360
-        If time_mode = 1 Then     'ノーマルモードならば
+        If time_mode = 1 Then     'ロングタイムモードならば
             time_aa = 720
         End If
         ' ta and tb are reset to 0 for the new stage, along with the countdown.
