@@ -30,8 +30,8 @@ Partial Public Class Form1
         If Label4.Visible = True Then
             Label4.Visible = False
         End If
-        Dim Person As Person
-        Dim mp As Integer
+        Dim RecData As MazeRecord
+        Dim FileNum As Integer
         Dim i As Integer
         ' Indices 1 to 10201 are cleared, and 10201 is 101 x 101. dm_aa must therefore have an
         ' upper bound of at least 10201. Index 0 is never touched here.
@@ -49,21 +49,21 @@ Partial Public Class Form1
         ' never appears under a wait cursor.
         Cursor.Current = Cursors.WaitCursor
 
-        ' FreeFile returns a file number not currently in use, so mp does not clash with other
-        ' open files.
-        mp = FreeFile()
+        ' FreeFile returns a file number not currently in use, so FileNum does not clash with
+        ' other open files.
+        FileNum = FreeFile()
         ' The file name has no folder, so it is looked up in the current working directory, not
         ' necessarily the program's folder. If it cannot be opened, the error handler ends the
-        ' program. Random mode needs a fixed record length, and Len(Person) sets it. Every record
-        ' in the file must be exactly the size of Person, and record i is read into dm_aa(i).
-        FileOpen(mp, "Maze-1.mazedat", OpenMode.Random, , , Len(Person))
-        ' FileGet record numbers start at 1, which is why both loops run from 1. Only the Namea
+        ' program. Random mode needs a fixed record length, and Len(RecData) sets it. Every record
+        ' in the file must be exactly the size of MazeRecord, and record i is read into dm_aa(i).
+        FileOpen(FileNum, "Maze-1.mazedat", OpenMode.Random, , , Len(RecData))
+        ' FileGet record numbers start at 1, which is why both loops run from 1. Only the Cell
         ' field of each record is kept.
         For i = 1 To 10201
-            FileGet(mp, Person, i)
-            dm_aa(i) = Person.Namea
+            FileGet(FileNum, RecData, i)
+            dm_aa(i) = RecData.Cell
         Next
-        FileClose(mp)
+        FileClose(FileNum)
         Cursor.Current = Cursors.Default
         ''''''''''''''time_aa限定'''''''''''''
         time_aa = 360   'time_aa限定

@@ -14,7 +14,7 @@ Partial Public Class Form1
         ' reports an error and then returns to the menu.
         On Error GoTo err_MenuItem3
         Dim FileNum As Integer
-        Dim RecData As New Person
+        Dim RecData As New MazeRecord
         Dim i As Integer
         ' Timer1 is stopped before the grid and meshes are replaced, and it is restarted only as
         ' the last step of this handler. The MsgBox below runs a modal message loop, and a Windows
@@ -54,13 +54,13 @@ Partial Public Class Form1
         ' That need not be the folder that holds the executable. Len of the structure gives the
         ' fixed record length for Random mode. It must equal the length used when Maze-2.mazedat
         ' was written. Record i is read from byte offset (i - 1) * Len(RecData), so any size
-        ' change in Person shifts every record after the first.
+        ' change in MazeRecord shifts every record after the first.
         FileOpen(FileNum, "Maze-2.mazedat", OpenMode.Random, , , Len(RecData))
         ' Record numbers in a Random file start at 1, so record i lands directly in dm_aa(i). This
         ' handler never writes index 0 of dm_aa.
         For i = 1 To 10201     '10201ブロック
             FileGet(FileNum, RecData, i)
-            dm_aa(i) = RecData.Namea
+            dm_aa(i) = RecData.Cell
         Next
         FileClose(FileNum)
         Cursor.Current = Cursors.Default

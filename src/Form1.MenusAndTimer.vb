@@ -13,9 +13,9 @@ Partial Public Class Form1
 #End Region
 
 #Region "変数定義"
-	Public Structure Person
+	Public Structure MazeRecord
 		Dim ID As Integer
-		<VBFixedString(2)> Dim Namea As String
+		<VBFixedString(2)> Dim Cell As String
 	End Structure
 	Public Structure Person2
 		Dim ID As Integer
