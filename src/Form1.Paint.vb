@@ -114,7 +114,7 @@ Partial Public Class Form1
             ' and -17, so the goal sits between them.
             mtrl2.Translate(-20, 0, -26)
             direct3DDevice_.Transform.World = mtrl2
-            meshgall.DrawSubset(0)
+            meshgoal.DrawSubset(0)
 
             ' One wall color shared by all 473 wall meshes of this maze; a per-wall color would
             ' need a new material assignment before that wall. Ambient stays (250, 200, 200) from
@@ -1410,7 +1410,7 @@ Partial Public Class Form1
             mesh420.DrawSubset(0)
             mtrl2.Translate(-22.5, 0, -26)
             direct3DDevice_.Transform.World = mtrl2
-            ' Row -26 is the goal's row. The goal (meshgall) was drawn earlier at x -20, between
+            ' Row -26 is the goal's row. The goal (meshgoal) was drawn earlier at x -20, between
             ' the walls at x -22.5 and x -17.
             mesh421.DrawSubset(0)
             mtrl2.Translate(-17, 0, -26)
@@ -1610,7 +1610,7 @@ Partial Public Class Form1
             ' two units west.
             mtrl2.Translate(-26, 0, -45)
             direct3DDevice_.Transform.World = mtrl2
-            meshgall.DrawSubset(0)
+            meshgoal.DrawSubset(0)
 
             ' Wall material for all 607 walls of this maze. The specular color and sharpness still
             ' come from the floor settings above.

@@ -341,7 +341,7 @@ err:
         meshfloor = Mesh.Box(direct3DDevice_, 101.0F, 1.0F, 101.0F)
         mesh3DText = Mesh.TextFromFont(Me.direct3DDevice_, ourFont, "Maze Quick Box", 0.001F, 0.5F)
         ' Radius 0.28 with 36 slices and 36 stacks.
-        meshgall = Mesh.Sphere(Me.direct3DDevice_, 0.28F, 36, 36)
+        meshgoal = Mesh.Sphere(Me.direct3DDevice_, 0.28F, 36, 36)
 
         If game_aa = 1 Then
         End If

@@ -55,7 +55,7 @@ Partial Public Class Form1
     Dim camp_dm_itizi_x, camp_dm_itizi_y, camp_dm_itizi_z As Single
     Dim cam_hooko, cam_hookomae As Integer
     Dim cam_j As Single
-    Dim camv_x, camv_y, camv_z, camv2_x, camv2_t, camv2_z As Single
+    Dim camv_x, camv_y, camv_z, camv2_x, camv2_y, camv2_z As Single
     Dim angle As Single
     ''' <summary>
     ''' All five names here are Integer and start at 0. An Integer holds values up to 2,147,483,647.
@@ -97,7 +97,7 @@ Partial Public Class Form1
     ''' NullReferenceException.
     ''' </summary>
     Private meshfloor As Microsoft.DirectX.Direct3D.Mesh
-    Private meshgall As Microsoft.DirectX.Direct3D.Mesh
+    Private meshgoal As Microsoft.DirectX.Direct3D.Mesh
     ''' <summary>
     ''' mesh1 through mesh607 are 607 separate fields rather than an array, so no loop can reach
     ''' them by number. Code that loads, draws or releases them must name each field on its own, and
