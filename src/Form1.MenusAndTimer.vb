@@ -4,13 +4,9 @@ Option Explicit On
 Imports Microsoft.DirectX
 Imports Microsoft.DirectX.Direct3D
 Imports Microsoft.VisualBasic
-Imports System.Threading
 
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
-
-#Region " Windows フォーム デザイナで生成されたコード "
-#End Region
 
 #Region "変数定義"
 	Public Structure MazeRecord
@@ -25,7 +21,7 @@ Partial Public Class Form1
 
 #Region "バージョン情報"
 	Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
-		MsgBox("Maze Quick Box version1.0  Copyright 2005.12-2006.01  Callatec JAPAN", 0, "バージョン情報")
+		MsgBox("Maze Quick Box version1.0  Copyright 2005.12-2006.01  Callatec JAPAN", MsgBoxStyle.OkOnly, "バージョン情報")
 	End Sub
 #End Region
 

@@ -40,9 +40,8 @@ Partial Public Class Form1
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents Label1 As System.Windows.Forms.Label
     ''' <summary>
-    ''' In VB.NET one As clause types every name listed before it, so game_aa, me_x, me_y and j are
-    ''' all Integer and each starts at 0. Because j is a field, its value persists between calls,
-    ''' and any method that changes it changes it for every other method of the form.
+    ''' j starts at 0. Because j is a field, its value persists between calls, and any method that
+    ''' changes it changes it for every other method of the form.
     ''' </summary>
     Dim j As Integer
     ''' <summary>
@@ -58,7 +57,7 @@ Partial Public Class Form1
     Dim camv_x, camv_y, camv_z, camv2_x, camv2_y, camv2_z As Single
     Dim angle As Single
     ''' <summary>
-    ''' All five names here are Integer and start at 0. An Integer holds values up to 2,147,483,647.
+    ''' All four names here are Integer and start at 0. An Integer holds values up to 2,147,483,647.
     ''' </summary>
     Dim time_aa As Integer
     Dim ta As Integer
